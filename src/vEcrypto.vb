@@ -73,8 +73,8 @@ Public Class vEcrypto
         Dim fsInput As New System.IO.FileStream(sInputFilename, System.IO.FileMode.Open, System.IO.FileAccess.Read)
         Dim fsEncrypted As New System.IO.FileStream(sOutputFilename, System.IO.FileMode.Create, System.IO.FileAccess.Write)
         Dim DES As New System.Security.Cryptography.DESCryptoServiceProvider() 'Creates a new DES crypto object
-        DES.Key = System.Text.ASCIIEncoding.ASCII.GetBytes(sKey) 'Sets the key of the DES crypto service provider
-        DES.IV = System.Text.ASCIIEncoding.ASCII.GetBytes(sKey) 'Sets the initialization vector of the DES crypto service provider
+        DES.Key = System.Text.ASCIIEncoding.ASCII.GetBytes(sKey.Substring(0, 8)) 'Sets the key of the DES crypto service provider
+        DES.IV = System.Text.ASCIIEncoding.ASCII.GetBytes(sKey.Substring(0, 8)) 'Sets the initialization vector of the DES crypto service provider
         Dim desencrypt As System.Security.Cryptography.ICryptoTransform
         desencrypt = DES.CreateEncryptor() 'Create a DES encryptor from the above values
         Dim cryptostream As New System.Security.Cryptography.CryptoStream(fsEncrypted, desencrypt, System.Security.Cryptography.CryptoStreamMode.Write) 'Create a symmetric crypto stream
@@ -90,9 +90,9 @@ Public Class vEcrypto
         'Creates a new DES crypto object
         Dim DES As New System.Security.Cryptography.DESCryptoServiceProvider()
         'Sets the key of the DES crypto service provider
-        DES.Key = System.Text.ASCIIEncoding.ASCII.GetBytes(sKey)
+        DES.Key = System.Text.ASCIIEncoding.ASCII.GetBytes(sKey.Substring(0, 8))
         'Sets the initialization vector of the DES crypto service provider
-        DES.IV = System.Text.ASCIIEncoding.ASCII.GetBytes(sKey)
+        DES.IV = System.Text.ASCIIEncoding.ASCII.GetBytes(sKey.Substring(0, 8))
         'Opens a file stream for the encrypted file to be read from
         Dim fsread As New System.IO.FileStream(sInputFilename, System.IO.FileMode.Open, System.IO.FileAccess.Read)
         'Creates a decryptor from the above values
