@@ -36,14 +36,14 @@ Partial Class help
         Me.txt_help.ReadOnly = True
         Me.txt_help.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.txt_help.Size = New System.Drawing.Size(460, 300)
-        Me.txt_help.TabIndex = 0
+        Me.txt_help.TabIndex = 1
         '
         'cmd_Close
         '
         Me.cmd_Close.Location = New System.Drawing.Point(397, 320)
         Me.cmd_Close.Name = "cmd_Close"
         Me.cmd_Close.Size = New System.Drawing.Size(75, 25)
-        Me.cmd_Close.TabIndex = 1
+        Me.cmd_Close.TabIndex = 0
         Me.cmd_Close.Text = "Close"
         Me.cmd_Close.UseVisualStyleBackColor = True
         '
