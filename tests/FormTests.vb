@@ -36,15 +36,20 @@ Public Class FormTests
         Assert.StartsWith("Encoded Message Decoded successfully at ", form.status.Text)
     End Sub
 
+    ' Encode to File of "a secret" into target, as chosen in the save dialog; returns the message shown
+    Private Function EncodeToFile(target As String, password As String) As String
+        form.txt_input.Text = "a secret"
+        form.chk_efile.Checked = True
+        form.txt_epasword.Text = password
+        form.SaveFileDialog1.FileName = target
+        Raise(form.SaveFileDialog1, "OnFileOk", New CancelEventArgs)
+        Return MessageText(Sub() form.cmd_Encode.PerformClick())
+    End Function
+
     <Fact>
     Public Sub FileEncodedWithLongPasswordDecodesWithTheSamePassword()
         Dim target As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-        form.txt_input.Text = "a secret"
-        form.chk_efile.Checked = True
-        form.txt_epasword.Text = "twelve chars"
-        form.SaveFileDialog1.FileName = target
-        Raise(form.SaveFileDialog1, "OnFileOk", New CancelEventArgs)
-        Assert.Equal("Message Encoded within the file Successfully", MessageText(Sub() form.cmd_Encode.PerformClick()))
+        Assert.Equal("Message Encoded within the file Successfully", EncodeToFile(target, "twelve chars"))
         Assert.False(File.Exists(target))
 
         form.tab_EncDec.SelectedIndex = 1
@@ -60,12 +65,7 @@ Public Class FormTests
     <Fact>
     Public Sub ShortPasswordIsRefusedOnBothTabs()
         Dim target As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-        form.txt_input.Text = "a secret"
-        form.chk_efile.Checked = True
-        form.txt_epasword.Text = "seven77"
-        form.SaveFileDialog1.FileName = target
-        Raise(form.SaveFileDialog1, "OnFileOk", New CancelEventArgs)
-        Assert.Equal("Password must be at least 8 characters", MessageText(Sub() form.cmd_Encode.PerformClick()))
+        Assert.Equal("Password must be at least 8 characters", EncodeToFile(target, "seven77"))
         Assert.False(File.Exists(target & ".vCrypt"))
 
         form.tab_EncDec.SelectedIndex = 1
