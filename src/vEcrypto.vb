@@ -1,5 +1,6 @@
 Public Class vEcrypto
     Dim path As String
+    Dim dpath As String
     'For Form Move
     Dim drag As Boolean
     Dim mousex As Integer
@@ -131,6 +132,10 @@ Public Class vEcrypto
             Next
             Dim sw As System.IO.StreamWriter  'establishment of streamwriter variable
             Dim sr As String
+            If path = "" Then
+                MessageBox.Show("Select an output target first.")
+                Exit Sub
+            End If
             sw = System.IO.File.CreateText(path) 'creates the file to write to it
             For Each sr In txt_input.Lines()
                 sw.WriteLine(sr)
@@ -173,8 +178,8 @@ Public Class vEcrypto
     End Sub
 
     Private Sub OpenFileDialog1_FileOk(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog1.FileOk
-        path = OpenFileDialog1.FileName
-        txt_dpath.Text = path
+        dpath = OpenFileDialog1.FileName
+        txt_dpath.Text = dpath
 
     End Sub
 
@@ -206,7 +211,11 @@ Public Class vEcrypto
             End If
 
             Dim password As String = txt_dpasword.Text.ToString  ' Taking the password as a String
-            DecryptFile(path, "Data/temp.txt", password)     ' Calling the decryption module
+            If dpath = "" Then
+                MessageBox.Show("Select an encrypted file first.")
+                Exit Sub
+            End If
+            DecryptFile(dpath, "Data/temp.txt", password)     ' Calling the decryption module
             '  The decoded text is stored temporarily in a file in the Data folder
             Dim fileTextread As String = My.Computer.FileSystem.ReadAllText("Data/temp.txt")
             System.IO.File.Delete("Data/temp.txt")

@@ -63,15 +63,29 @@ Public Class FormTests
     End Sub
 
     <Fact>
-    Public Sub ShortPasswordIsRefusedOnBothTabs()
-        Dim target As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-        Assert.Equal("Password must be at least 8 characters", EncodeToFile(target, "seven77"))
-        Assert.False(File.Exists(target & ".vCrypt"))
-
+    Public Sub ShortPasswordOrNoChosenFileIsRefusedOnBothTabs()
         form.tab_EncDec.SelectedIndex = 1
         form.chk_DecodeFile.Checked = True
         form.txt_dpasword.Text = "seven77"
         Assert.Equal("Password must be of more than 8 characters", MessageText(Sub() form.cmd_Decode.PerformClick()))
+        form.txt_dpasword.Text = "eight888"
+        Assert.Equal("Select an encrypted file first.", MessageText(Sub() form.cmd_Decode.PerformClick()))
+
+        ' A file chosen to decode is no target for Encode to File
+        Dim chosen As String = Path.GetTempFileName()
+        form.OpenFileDialog1.FileName = chosen
+        Raise(form.OpenFileDialog1, "OnFileOk", New CancelEventArgs)
+        form.tab_EncDec.SelectedIndex = 0
+        form.txt_input.Text = "a secret"
+        form.chk_efile.Checked = True
+        form.txt_epasword.Text = "eight888"
+        Assert.Equal("Select an output target first.", MessageText(Sub() form.cmd_Encode.PerformClick()))
+        Assert.True(File.Exists(chosen))
+        File.Delete(chosen)
+
+        Dim target As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Assert.Equal("Password must be at least 8 characters", EncodeToFile(target, "seven77"))
+        Assert.False(File.Exists(target & ".vCrypt"))
     End Sub
 
     <Fact>
