@@ -73,19 +73,23 @@ Public Class vEcrypto
     Public Sub EncryptFile(ByVal sInputFilename As String, ByVal sOutputFilename As String, ByVal sKey As String)
         Dim fsInput As New System.IO.FileStream(sInputFilename, System.IO.FileMode.Open, System.IO.FileAccess.Read)
         Dim fsEncrypted As New System.IO.FileStream(sOutputFilename, System.IO.FileMode.Create, System.IO.FileAccess.Write)
-        Dim DES As New System.Security.Cryptography.DESCryptoServiceProvider() 'Creates a new DES crypto object
-        DES.Key = System.Text.ASCIIEncoding.ASCII.GetBytes(sKey.Substring(0, 8)) 'Sets the key of the DES crypto service provider
-        DES.IV = System.Text.ASCIIEncoding.ASCII.GetBytes(sKey.Substring(0, 8)) 'Sets the initialization vector of the DES crypto service provider
-        Dim desencrypt As System.Security.Cryptography.ICryptoTransform
-        desencrypt = DES.CreateEncryptor() 'Create a DES encryptor from the above values
-        Dim cryptostream As New System.Security.Cryptography.CryptoStream(fsEncrypted, desencrypt, System.Security.Cryptography.CryptoStreamMode.Write) 'Create a symmetric crypto stream
-        'Read and encrypt all the data
-        Dim byt As Byte() = New Byte(CInt(fsInput.Length - 1)) {}
-        fsInput.Read(byt, 0, byt.Length)
-        cryptostream.Write(byt, 0, byt.Length) 'Write out all bytes from the file
+        Try
+            Dim DES As New System.Security.Cryptography.DESCryptoServiceProvider() 'Creates a new DES crypto object
+            DES.Key = System.Text.ASCIIEncoding.ASCII.GetBytes(sKey.Substring(0, 8)) 'Sets the key of the DES crypto service provider
+            DES.IV = System.Text.ASCIIEncoding.ASCII.GetBytes(sKey.Substring(0, 8)) 'Sets the initialization vector of the DES crypto service provider
+            Dim desencrypt As System.Security.Cryptography.ICryptoTransform
+            desencrypt = DES.CreateEncryptor() 'Create a DES encryptor from the above values
+            Dim cryptostream As New System.Security.Cryptography.CryptoStream(fsEncrypted, desencrypt, System.Security.Cryptography.CryptoStreamMode.Write) 'Create a symmetric crypto stream
+            'Read and encrypt all the data
+            Dim byt As Byte() = New Byte(CInt(fsInput.Length - 1)) {}
+            fsInput.Read(byt, 0, byt.Length)
+            cryptostream.Write(byt, 0, byt.Length) 'Write out all bytes from the file
 
-        cryptostream.Close() 'Close open files/crypto streams
-        fsInput.Close()
+            cryptostream.Close() 'Close open files/crypto streams
+        Finally
+            fsInput.Close()
+            fsEncrypted.Close()
+        End Try
     End Sub
     Public Sub DecryptFile(ByVal sInputFilename As String, ByVal sOutputFilename As String, ByVal sKey As String)
         'Creates a new DES crypto object
@@ -104,11 +108,15 @@ Public Class vEcrypto
         cryptostreamDecr = New System.Security.Cryptography.CryptoStream(fsread, desdecrypt, System.Security.Cryptography.CryptoStreamMode.Read)
         'Creates a stream for the decrypted file to be written to
         Dim fsDecrypted As New System.IO.StreamWriter(sOutputFilename)
-        'Writes the contents of the decrypted stream to the decrypted file
-        fsDecrypted.Write(New System.IO.StreamReader(cryptostreamDecr).ReadToEnd)
-        'Close the decrypted file
-        fsDecrypted.Flush()
-        fsDecrypted.Close()
+        Try
+            'Writes the contents of the decrypted stream to the decrypted file
+            fsDecrypted.Write(New System.IO.StreamReader(cryptostreamDecr).ReadToEnd)
+            fsDecrypted.Flush()
+        Finally
+            'Close the decrypted file and the encrypted one
+            fsDecrypted.Close()
+            fsread.Close()
+        End Try
     End Sub
 
     Private Sub cmd_Encode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_Encode.Click
@@ -154,6 +162,7 @@ Public Class vEcrypto
             Dim pass As String = txt_epasword.Text.ToString   ' Taking the password as a String
             Dim handle As System.Runtime.InteropServices.GCHandle = Runtime.InteropServices.GCHandle.Alloc(pass, Runtime.InteropServices.GCHandleType.Pinned) 'allocates a pinned GCHandle for the password
             EncryptFile(path, path & ".vCrypt", pass)   ' CAlling the encryption module
+            handle.Free()
             System.IO.File.Delete(path)
             sw.Close()
             txt_epasword.Text = ""
