@@ -224,7 +224,12 @@ Public Class vEcrypto
                 MessageBox.Show("Select an encrypted file first.")
                 Exit Sub
             End If
-            DecryptFile(dpath, "Data/temp.txt", password)     ' Calling the decryption module
+            Try
+                DecryptFile(dpath, "Data/temp.txt", password)     ' Calling the decryption module
+            Catch ex As Exception
+                MessageBox.Show("The file could not be decoded: " & ex.Message)
+                Exit Sub
+            End Try
             '  The decoded text is stored temporarily in a file in the Data folder
             Dim fileTextread As String = My.Computer.FileSystem.ReadAllText("Data/temp.txt")
             System.IO.File.Delete("Data/temp.txt")

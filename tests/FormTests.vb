@@ -54,9 +54,11 @@ Public Class FormTests
 
         form.tab_EncDec.SelectedIndex = 1
         form.chk_DecodeFile.Checked = True
-        form.txt_dpasword.Text = "twelve chars"
+        form.txt_dpasword.Text = "abcdefgh"
         form.OpenFileDialog1.FileName = target & ".vCrypt"
         Raise(form.OpenFileDialog1, "OnFileOk", New CancelEventArgs)
+        Assert.StartsWith("The file could not be decoded: ", MessageText(Sub() form.cmd_Decode.PerformClick()))
+        form.txt_dpasword.Text = "twelve chars"
         form.cmd_Decode.PerformClick()
         Assert.Equal("a secret", form.txt_DecodedText.Text.TrimEnd())
         File.Delete(target & ".vCrypt")
