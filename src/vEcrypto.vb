@@ -159,7 +159,7 @@ Public Class vEcrypto
                 MessageBox.Show("Password must not exceed 24 characters")
                 Exit Sub
             End If
-            Dim pass As String = txt_epasword.Text.ToString   ' Taking the password as a String
+            Dim pass As String = txt_epasword.Text   ' Taking the password as a String
             Dim handle As System.Runtime.InteropServices.GCHandle = Runtime.InteropServices.GCHandle.Alloc(pass, Runtime.InteropServices.GCHandleType.Pinned) 'allocates a pinned GCHandle for the password
             EncryptFile(path, path & ".vCrypt", pass)   ' CAlling the encryption module
             handle.Free()
@@ -219,13 +219,12 @@ Public Class vEcrypto
                 Exit Sub
             End If
 
-            Dim password As String = txt_dpasword.Text.ToString  ' Taking the password as a String
             If dpath = "" Then
                 MessageBox.Show("Select an encrypted file first.")
                 Exit Sub
             End If
             Try
-                DecryptFile(dpath, "Data/temp.txt", password)     ' Calling the decryption module
+                DecryptFile(dpath, "Data/temp.txt", txt_dpasword.Text)     ' Calling the decryption module
             Catch ex As Exception
                 MessageBox.Show("The file could not be decoded: " & ex.Message)
                 Exit Sub
