@@ -208,8 +208,8 @@ Public Class vEcrypto
         Else
             'Else is for both text and text file option chacked.
             txt_DecodedText.Text = ""
-            For Each Charactereh As String In txt_EncodedText.Text
-                txt_DecodedText.Text = txt_DecodedText.Text & Chr(Asc(Charactereh) - 7)
+            For Each Characterd As String In txt_EncodedText.Text
+                txt_DecodedText.Text = txt_DecodedText.Text & Chr(Asc(Characterd) - 7)
             Next
             If txt_dpasword.TextLength < 8 Then
                 MessageBox.Show("Password must be of more than 8 characters")
